@@ -1,0 +1,85 @@
+''' <summary>
+''' Composes a border setting in Ret from the width, unit, style and colour, separated by spaces.
+''' Each handler rebuilds Ret from the controls rather than editing the existing text.
+''' </summary>
+Public Class BorderDialog
+
+    '*****************************************************************************************************
+
+    'OK BUTTON HANDLER ******************************************************************
+
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+
+        'This button returns an OK dialog result to the application, closing the dialog.
+        DialogResult = DialogResult.OK
+        Me.Close()
+
+    End Sub
+
+    '*****************************************************************************************************
+
+    'CANCEL BUTTON HANDLER ******************************************************************
+
+    Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
+
+        'This button returns a Cancel dialog result to the application, closing the dialog.
+        DialogResult = DialogResult.Cancel
+        ' Pressing Esc also ends up here, because Cancel_Button is the form's CancelButton.
+        Me.Close()
+
+    End Sub
+
+    '*****************************************************************************************************
+
+    'BROWSE BUTTON HANDLER  ******************************************************************
+
+    Private Sub Browse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Browse.Click
+        Dim FileDialog As New AdvancedColorDialog
+
+        ' Any result other than Cancel is taken as acceptance.
+        If FileDialog.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
+            ColorImg.BackColor = FileDialog.PreView.BackColor
+            ' Only this handler writes all four parts. For example, width 2, unit "px" and style
+            ' "solid" give "2px solid " followed by the chosen colour's text. Changing the width,
+            ' unit or style afterwards rewrites Ret with fewer parts, so the colour has to be
+            ' chosen last.
+            Ret.Text = Thick.Value & Kind.Text & " " & Style.Text & " " & FileDialog.Color
+        End If
+
+    End Sub
+
+    '*****************************************************************************************************
+
+    'STYLE SELECTED INDEX CHANGED HANDLER  ******************************************************************
+
+    Private Sub Style_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Style.SelectedIndexChanged
+
+        'Updates the return text property according to the new value.
+        Ret.Text = Thick.Value & Kind.Text & " " & Style.Text
+
+
+    End Sub
+
+    '*****************************************************************************************************
+
+    'KIND SELECTED INDEX CHANGED HANDLER  ******************************************************************
+
+    Private Sub Kind_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kind.SelectedIndexChanged
+
+        'Updates the return text property according to the new value.
+        Ret.Text = Thick.Value & Kind.Text
+
+
+    End Sub
+
+    '*****************************************************************************************************
+
+    'THICK VALUE CHANGED HANDLER ******************************************************************
+    Private Sub Thick_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Thick.ValueChanged
+
+        'Updates the return text property according to the new value.
+        Ret.Text = Thick.Value
+
+    End Sub
+
+End Class
