@@ -1,0 +1,54 @@
+Imports System.Windows.Forms.Design
+
+''' <summary>
+''' Stands in for the property grid's editor service: it shows the editor's dialog or drop-down
+''' control, lets the test act on it as a user would, and reports how the dialog ended.
+''' </summary>
+Public Class FakeEditorService
+    Implements IServiceProvider, IWindowsFormsEditorService
+
+    Private ReadOnly Act As Action(Of System.Windows.Forms.Control)
+
+    Public Sub New(ByVal Act As Action(Of System.Windows.Forms.Control))
+        Me.Act = Act
+    End Sub
+
+    Public Function GetService(ByVal serviceType As Type) As Object Implements IServiceProvider.GetService
+        Return If(serviceType Is GetType(IWindowsFormsEditorService), Me, Nothing)
+    End Function
+
+    Public Function ShowDialog(ByVal dialog As System.Windows.Forms.Form) As System.Windows.Forms.DialogResult Implements IWindowsFormsEditorService.ShowDialog
+        dialog.Show()
+        Act(dialog)
+        Return dialog.DialogResult
+    End Function
+
+    Public Sub DropDownControl(ByVal control As System.Windows.Forms.Control) Implements IWindowsFormsEditorService.DropDownControl
+        Act(control)
+    End Sub
+
+    Public Sub CloseDropDown() Implements IWindowsFormsEditorService.CloseDropDown
+    End Sub
+End Class
+
+Public Module MainWindow
+    ''' <summary>
+    ''' The program's own main window, the instance that the element classes reach as Form, shown
+    ''' and holding a new document.
+    ''' </summary>
+    Public Function Open() As Markup_Designer.Form
+        Dim Window As Markup_Designer.Form = Markup_Designer.My.MyProject.Forms.Form
+        Window.Show()
+        Window.NewButton.PerformClick()
+        Return Window
+    End Function
+
+    ''' <summary>
+    ''' Adds an element of the named class under the selected node, as the Add button does.
+    ''' </summary>
+    Public Function Add(ByVal Window As Markup_Designer.Form, ByVal ClassName As String) As System.Windows.Forms.TreeNode
+        Window.ElementList.SelectedItem = ClassName
+        Window.AddButton.PerformClick()
+        Return Window.Editor.SelectedNode
+    End Function
+End Module
