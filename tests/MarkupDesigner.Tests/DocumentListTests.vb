@@ -1,24 +1,25 @@
 Public Class DocumentListTests
+    Inherits MainWindowTest
 
     ''' <summary>
     ''' Builds styling > style s1, style (no id); button b1 (class "menu big") > span p1 (class
     ''' "menu"), param (no id).
     ''' </summary>
     Private Function Build() As Markup_Designer.Form
-        Dim Window = MainWindow.Open()
+        Open()
         Window.Editor.SelectedNode = Window.Styles
-        CType(MainWindow.Add(Window, "style").Tag, style).id = "s1"
+        CType(Add("style").Tag, style).id = "s1"
         Window.Editor.SelectedNode = Window.Styles
-        MainWindow.Add(Window, "style")
+        Add("style")
         Window.Editor.SelectedNode = Nothing
-        Dim Button = MainWindow.Add(Window, "button")
+        Dim Button = Add("button")
         CType(Button.Tag, button).id = "b1"
         CType(Button.Tag, button)._class = "menu big"
-        Dim Span = CType(MainWindow.Add(Window, "span").Tag, span)
+        Dim Span = CType(Add("span").Tag, span)
         Span.id = "p1"
         Span._class = "menu"
         Window.Editor.SelectedNode = Button
-        MainWindow.Add(Window, "param")
+        Add("param")
         Window.Editor.SelectedNode = Button
         Return Window
     End Function
@@ -51,7 +52,7 @@ Public Class DocumentListTests
     <Fact>
     Public Sub PropertyGettersOfferTheDocumentsStylesAndIds()
         Dim Window = Build()
-        Dim Second = CType(MainWindow.Add(Window, "button").Tag, button)
+        Dim Second = CType(Add("button").Tag, button)
         Dim Style = Second.style
         Assert.Equal(New Object() {"s1"}, Items(Window.Dropper))
         Dim NavDown = Second.navDown

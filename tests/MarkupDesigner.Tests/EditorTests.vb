@@ -1,9 +1,10 @@
 Public Class EditorTests
+    Inherits MainWindowTest
 
     <Fact>
     Public Sub DropDownGetterFillsDropperAndTheEditorReturnsThePickedItem()
-        Dim Window = MainWindow.Open()
-        Dim Element = CType(MainWindow.Add(Window, "timing").Tag, timing)
+        Open()
+        Dim Element = CType(Add("timing").Tag, timing)
         Element.clock = "title"
         Dim Value = Element.clock
         Assert.Equal(New Object() {"application", "page", "title"}, Window.Dropper.Items.Cast(Of Object).ToArray)

@@ -1,26 +1,27 @@
 Public Class FormTests
+    Inherits MainWindowTest
 
     <Fact>
     Public Sub StartsWithStylingNodeAndAddPutsTheChosenElementInTreeAndGrid()
-        Dim Window = MainWindow.Open()
+        Open()
         Assert.Equal(1, Window.Editor.Nodes.Count)
         Assert.Same(Window.Styles, Window.Editor.Nodes(0))
         Assert.IsType(Of styling)(Window.Styles.Tag)
 
         Window.Editor.SelectedNode = Nothing
-        Dim Node = MainWindow.Add(Window, "button")
+        Dim Node = Add("button")
         Assert.IsType(Of button)(Node.Tag)
         Assert.Null(Node.Parent)
         Assert.Same(Node.Tag, Window.Grid.SelectedObject)
 
-        Dim Child = MainWindow.Add(Window, "span")
+        Dim Child = Add("span")
         Assert.Same(Node, Child.Parent)
     End Sub
 
     <Fact>
     Public Sub GridEditRefreshesTheNodeText()
-        Dim Window = MainWindow.Open()
-        Dim Node = MainWindow.Add(Window, "button")
+        Open()
+        Dim Node = Add("button")
         Assert.Equal("button", Node.Text)
         CType(Node.Tag, button).id = "b1"
         ' The grid raises PropertyValueChanged once it has set a value.
@@ -30,22 +31,22 @@ Public Class FormTests
 
     <Fact>
     Public Sub DeleteRemovesTheElementWithItsChildrenButNotStylingAndNewEmptiesTheDocument()
-        Dim Window = MainWindow.Open()
+        Open()
         Window.Editor.SelectedNode = Window.Styles
         Window.DeleteButton.PerformClick()
         Assert.Same(Window.Styles, Window.Editor.Nodes(0))
 
         Window.Editor.SelectedNode = Nothing
-        Dim Parent = MainWindow.Add(Window, "button")
-        MainWindow.Add(Window, "span")
+        Dim Parent = Add("button")
+        Add("span")
         Window.Editor.SelectedNode = Parent
         Window.DeleteButton.PerformClick()
         Assert.Equal(1, Window.Editor.Nodes.Count)
 
         Window.Editor.SelectedNode = Window.Styles
-        MainWindow.Add(Window, "style")
+        Add("style")
         Window.Editor.SelectedNode = Nothing
-        MainWindow.Add(Window, "span")
+        Add("span")
         Window.NewButton.PerformClick()
         Assert.Equal(1, Window.Editor.Nodes.Count)
         Assert.Equal(0, Window.Styles.Nodes.Count)

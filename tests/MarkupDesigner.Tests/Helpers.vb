@@ -31,13 +31,17 @@ Public Class FakeEditorService
     End Sub
 End Class
 
-Public Module MainWindow
-    ''' <summary>
-    ''' The program's own main window, the instance that the element classes reach as Form, shown
-    ''' and holding a new document.
-    ''' </summary>
-    Public Function Open() As Markup_Designer.Form
-        Dim Window As Markup_Designer.Form = Markup_Designer.My.MyProject.Forms.Form
+''' <summary>
+''' Base of the tests that work in the program's own main window, the instance that the element
+''' classes reach as Form. Each test gets it shown with a new document and disposes it at the end.
+''' </summary>
+Public MustInherit Class MainWindowTest
+    Implements IDisposable
+
+    Protected Window As Markup_Designer.Form
+
+    Protected Function Open() As Markup_Designer.Form
+        Window = Markup_Designer.My.MyProject.Forms.Form
         Window.Show()
         Window.NewButton.PerformClick()
         Return Window
@@ -46,9 +50,13 @@ Public Module MainWindow
     ''' <summary>
     ''' Adds an element of the named class under the selected node, as the Add button does.
     ''' </summary>
-    Public Function Add(ByVal Window As Markup_Designer.Form, ByVal ClassName As String) As System.Windows.Forms.TreeNode
+    Protected Function Add(ByVal ClassName As String) As System.Windows.Forms.TreeNode
         Window.ElementList.SelectedItem = ClassName
         Window.AddButton.PerformClick()
         Return Window.Editor.SelectedNode
     End Function
-End Module
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Window IsNot Nothing Then Window.Dispose()
+    End Sub
+End Class
