@@ -26,7 +26,8 @@ Public Class PropertyTimeDialog
         If svc Is Nothing Then Return value
 
         Dim dlg As New TimeDialog
-        dlg.Time.Text = CStr(value)
+        ' A new element's time is Nothing, which the masked box does not take.
+        dlg.Time.Text = Convert.ToString(value)
 
         ' Display the dialog- if the user clicks OK,
         ' return the time they entered.

@@ -26,11 +26,12 @@ Public Class EditorTests
             End Sub), "00:00:01:00")
         Assert.Equal("00:01:02:03", Entered)
 
+        ' A new element's time is Nothing.
         Dim Kept = Editor.EditValue(Nothing, New FakeEditorService(
             Sub(Dialog)
                 CType(Dialog, TimeDialog).Time.Text = "00:01:02:03"
                 CType(Dialog, TimeDialog).Cancel_Button.PerformClick()
-            End Sub), "00:00:01:00")
-        Assert.Equal("00:00:01:00", Kept)
+            End Sub), Nothing)
+        Assert.Null(Kept)
     End Sub
 End Class
