@@ -40,7 +40,7 @@ Public Class param
 
 #Region "State"
 
-    Private avalue As String
+    Private avalue As Boolean
     ''' <summary>
     ''' The grid picks its editor from the declared property type, so value is edited as a Boolean.
     ''' </summary>

@@ -52,4 +52,13 @@ Public Class FormTests
         Assert.Equal(0, Window.Styles.Nodes.Count)
         Assert.IsType(Of styling)(Window.Editor.Nodes(0).Tag)
     End Sub
+
+    <Fact>
+    Public Sub NewParamValueReadsFalseAndKeepsTrue()
+        Open()
+        Dim Element = CType(Add("param").Tag, param)
+        Assert.False(Element.value)
+        Element.value = True
+        Assert.True(Element.value)
+    End Sub
 End Class
