@@ -29,7 +29,7 @@ Public Class BrowseDialog
         Dim Files As String()
         For Each Dir As String In Dirs
             Dim newNode As TreeNode
-            Dim x() As String = Dir.Split("\"c)
+            Dim x() As String = Dir.Split("\"c, "/"c)
             newNode = TreeNode.Nodes.Add(x(x.Length - 1), x(x.Length - 1), 0)
             FillDirectories(newNode, Dir)
             ' Only files inside subdirectories get nodes; files sitting directly in
