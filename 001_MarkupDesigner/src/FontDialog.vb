@@ -6,7 +6,7 @@ Public Class FontDialog
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Color = pxColor.BackColor
-        FontPath = "C:\WINDOWS\Fonts\" & Fonts.SelectedItem
+        FontPath = Environment.GetFolderPath(Environment.SpecialFolder.Fonts) & "\" & Fonts.SelectedItem
         Dim superfont As String = CType(Fonts.SelectedItem, String)
         ' The family name is the file name before its first dot, so "arial.ttf" gives "arial". The
         ' size is in pixels, at least 1.
@@ -20,7 +20,7 @@ Public Class FontDialog
     End Sub
 
     Private Sub FontDialog_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim files As String() = System.IO.Directory.GetFiles("C:\WINDOWS\Fonts")
+        Dim files As String() = System.IO.Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.Fonts))
         For Each file As String In files
             ' Only files whose extension is exactly lowercase .ttf are listed.
             If Path.GetExtension(file) = ".ttf" Then

@@ -24,6 +24,8 @@ Partial Class Form
         Me.DeleteButton = New System.Windows.Forms.ToolStripButton
         Me.ElementList = New System.Windows.Forms.ToolStripComboBox
         Me.AddButton = New System.Windows.Forms.ToolStripButton
+        Me.ContentButton = New System.Windows.Forms.ToolStripButton
+        Me.FontButton = New System.Windows.Forms.ToolStripButton
         Me.SplitContainer = New System.Windows.Forms.SplitContainer
         Me.Editor = New System.Windows.Forms.TreeView
         Me.Grid = New System.Windows.Forms.PropertyGrid
@@ -36,7 +38,7 @@ Partial Class Form
         '
         'ToolStrip
         '
-        Me.ToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewButton, Me.DeleteButton, Me.ElementList, Me.AddButton})
+        Me.ToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewButton, Me.DeleteButton, Me.ElementList, Me.AddButton, Me.ContentButton, Me.FontButton})
         Me.ToolStrip.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip.Name = "ToolStrip"
         Me.ToolStrip.Size = New System.Drawing.Size(784, 25)
@@ -68,6 +70,18 @@ Partial Class Form
         Me.AddButton.Name = "AddButton"
         Me.AddButton.Size = New System.Drawing.Size(33, 22)
         Me.AddButton.Text = "Add"
+        '
+        'ContentButton
+        '
+        Me.ContentButton.Name = "ContentButton"
+        Me.ContentButton.Size = New System.Drawing.Size(54, 22)
+        Me.ContentButton.Text = "Content"
+        '
+        'FontButton
+        '
+        Me.FontButton.Name = "FontButton"
+        Me.FontButton.Size = New System.Drawing.Size(35, 22)
+        Me.FontButton.Text = "Font"
         '
         'SplitContainer
         '
@@ -135,6 +149,8 @@ Partial Class Form
     Friend WithEvents DeleteButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ElementList As System.Windows.Forms.ToolStripComboBox
     Friend WithEvents AddButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ContentButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents FontButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents SplitContainer As System.Windows.Forms.SplitContainer
     Friend WithEvents Editor As System.Windows.Forms.TreeView
     Friend WithEvents Grid As System.Windows.Forms.PropertyGrid

@@ -5,6 +5,10 @@
 Public Class Form
     Public Styles As TreeNode
     Public ProjectDirectory As String = CurDir()
+    ''' <summary>
+    ''' The content entered for each node of the document.
+    ''' </summary>
+    Private Contents As New Dictionary(Of TreeNode, String)
 
     Public Sub New()
         InitializeComponent()
@@ -17,6 +21,7 @@ Public Class Form
     ''' </summary>
     Private Sub NewDocument()
         Editor.Nodes.Clear()
+        Contents.Clear()
         Grid.SelectedObject = Nothing
         Styles = AddElement(Editor.Nodes, New styling)
     End Sub
@@ -29,21 +34,32 @@ Public Class Form
     End Function
 
     ''' <summary>
-    ''' The node's text is the class name, followed by the id once it is set.
+    ''' The node's text is the class name, followed by the id once it is set and the content once
+    ''' it is entered.
     ''' </summary>
     Private Sub ShowNode(ByVal Node As TreeNode)
         Dim id As String = ReadAttribute(Node.Tag, "id")
-        Node.Text = Node.Tag.GetType.Name & If(String.IsNullOrEmpty(id), "", " " & id)
+        Node.Text = Node.Tag.GetType.Name & If(String.IsNullOrEmpty(id), "", " " & id) & If(Contents.ContainsKey(Node), ": " & Contents(Node), "")
     End Sub
 
     ''' <summary>
-    ''' Reads a property by name whatever its case; Nothing when the element lacks it.
+    ''' An element's property by name whatever its case; Nothing when the element lacks it.
     ''' </summary>
-    Private Function ReadAttribute(ByVal Element As Object, ByVal Name As String) As String
-        Dim Prop As Reflection.PropertyInfo = Element.GetType.GetProperty(Name, Reflection.BindingFlags.IgnoreCase Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance)
-        If Prop Is Nothing Then Return Nothing
-        Return CStr(Prop.GetValue(Element, Nothing))
+    Private Function Attribute(ByVal Element As Object, ByVal Name As String) As Reflection.PropertyInfo
+        Return Element.GetType.GetProperty(Name, Reflection.BindingFlags.IgnoreCase Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance)
     End Function
+
+    Private Function ReadAttribute(ByVal Element As Object, ByVal Name As String) As String
+        If Attribute(Element, Name) Is Nothing Then Return Nothing
+        Return CStr(Attribute(Element, Name).GetValue(Element, Nothing))
+    End Function
+
+    ''' <summary>
+    ''' Sets the property when the element has it; other elements are left as they are.
+    ''' </summary>
+    Private Sub WriteAttribute(ByVal Element As Object, ByVal Name As String, ByVal Value As String)
+        If Attribute(Element, Name) IsNot Nothing Then Attribute(Element, Name).SetValue(Element, Value, Nothing)
+    End Sub
 
     Private Function AllNodes(ByVal Nodes As TreeNodeCollection) As List(Of TreeNode)
         Dim Found As New List(Of TreeNode)
@@ -126,5 +142,37 @@ Public Class Form
         Dim Node As TreeNode = AddElement(If(Editor.SelectedNode Is Nothing, Editor.Nodes, Editor.SelectedNode.Nodes), Element)
         Editor.SelectedNode = Node
         Grid.SelectedObject = Element
+    End Sub
+
+    ''' <summary>
+    ''' Opens Contentinput on the selected element's content; OK keeps the text with its node.
+    ''' </summary>
+    Private Sub ContentButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentButton.Click
+        If Editor.SelectedNode Is Nothing Then Exit Sub
+        Dim dlg As New Contentinput
+        If Contents.ContainsKey(Editor.SelectedNode) Then dlg.Content = Contents(Editor.SelectedNode)
+        If dlg.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+        Contents(Editor.SelectedNode) = dlg.Content
+        ShowNode(Editor.SelectedNode)
+    End Sub
+
+    ''' <summary>
+    ''' Opens FontDialog; OK sets font, size, colour and the filled-in times on the selected element,
+    ''' as far as it has them.
+    ''' </summary>
+    Private Sub FontButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontButton.Click
+        If Editor.SelectedNode Is Nothing Then Exit Sub
+        Dim dlg As New FontDialog
+        If dlg.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+        Dim Element As Object = Editor.SelectedNode.Tag
+        WriteAttribute(Element, "font", dlg.FontPath)
+        WriteAttribute(Element, "fontSize", dlg.emSize.Value & "px")
+        WriteAttribute(Element, "color", "rgb(" & dlg.Color.R & "," & dlg.Color.G & "," & dlg.Color.B & ")")
+        If dlg.Begin.MaskCompleted Then WriteAttribute(Element, "begin", dlg.Begin.Text)
+        If dlg.Ende.MaskCompleted Then
+            WriteAttribute(Element, "End", dlg.Ende.Text)
+            WriteAttribute(Element, "EndTime", dlg.Ende.Text)
+        End If
+        Grid.Refresh()
     End Sub
 End Class

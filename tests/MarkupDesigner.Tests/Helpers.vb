@@ -56,6 +56,20 @@ Public MustInherit Class MainWindowTest
         Return Window.Editor.SelectedNode
     End Function
 
+    ''' <summary>
+    ''' Once a dialog of type T is open, answers it as a user would, from inside its modal loop.
+    ''' </summary>
+    Protected Sub Answer(Of T As System.Windows.Forms.Form)(ByVal Act As Action(Of T))
+        Dim Handler As EventHandler = Nothing
+        Handler = Sub(sender, e)
+                      Dim Dialog = System.Windows.Forms.Application.OpenForms.OfType(Of T).FirstOrDefault(Function(Open) Open.Visible)
+                      If Dialog Is Nothing Then Exit Sub
+                      RemoveHandler System.Windows.Forms.Application.Idle, Handler
+                      Act(Dialog)
+                  End Sub
+        AddHandler System.Windows.Forms.Application.Idle, Handler
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         If Window IsNot Nothing Then Window.Dispose()
     End Sub
