@@ -5,6 +5,7 @@
 Public Class Form
     Public Styles As TreeNode
     Public ProjectDirectory As String = CurDir()
+
     ''' <summary>
     ''' The content entered for each node of the document.
     ''' </summary>
