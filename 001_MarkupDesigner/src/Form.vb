@@ -51,15 +51,17 @@ Public Class Form
     End Function
 
     Private Function ReadAttribute(ByVal Element As Object, ByVal Name As String) As String
-        If Attribute(Element, Name) Is Nothing Then Return Nothing
-        Return CStr(Attribute(Element, Name).GetValue(Element, Nothing))
+        Dim Prop As Reflection.PropertyInfo = Attribute(Element, Name)
+        If Prop Is Nothing Then Return Nothing
+        Return CStr(Prop.GetValue(Element, Nothing))
     End Function
 
     ''' <summary>
     ''' Sets the property when the element has it; other elements are left as they are.
     ''' </summary>
     Private Sub WriteAttribute(ByVal Element As Object, ByVal Name As String, ByVal Value As String)
-        If Attribute(Element, Name) IsNot Nothing Then Attribute(Element, Name).SetValue(Element, Value, Nothing)
+        Dim Prop As Reflection.PropertyInfo = Attribute(Element, Name)
+        If Prop IsNot Nothing Then Prop.SetValue(Element, Value, Nothing)
     End Sub
 
     Private Function AllNodes(ByVal Nodes As TreeNodeCollection) As List(Of TreeNode)
