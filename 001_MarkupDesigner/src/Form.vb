@@ -21,6 +21,7 @@ Public Class Form
     ''' Empties the document; only the styling node remains.
     ''' </summary>
     Private Sub NewDocument()
+        Editor.SelectedNode = Nothing
         Editor.Nodes.Clear()
         Contents.Clear()
         Grid.SelectedObject = Nothing

@@ -44,13 +44,16 @@ Public Class FormTests
         Assert.Equal(1, Window.Editor.Nodes.Count)
 
         Window.Editor.SelectedNode = Window.Styles
-        Add("style")
+        Dim Nested = Add("style")
         Window.Editor.SelectedNode = Nothing
         Add("span")
+        Window.Editor.SelectedNode = Nested
         Window.NewButton.PerformClick()
         Assert.Equal(1, Window.Editor.Nodes.Count)
         Assert.Equal(0, Window.Styles.Nodes.Count)
         Assert.IsType(Of styling)(Window.Editor.Nodes(0).Tag)
+        Dim Root = Add("button")
+        Assert.Same(Window.Editor.Nodes(1), Root)
     End Sub
 
     <Fact>
