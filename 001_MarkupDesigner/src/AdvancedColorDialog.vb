@@ -8,40 +8,46 @@ Public Class AdvancedColorDialog
             If value = "" Then Exit Property
             ' "rgba" must be tested before "rgb", since every "rgba(...)" string also starts with
             ' "rgb".
-            If value.ToLower.StartsWith("rgba") Then
-                RGBOption.Checked = True
-                RGBACheck.Checked = True
+            Try
+                If value.ToLower.StartsWith("rgba") Then
+                    RGBOption.Checked = True
+                    RGBACheck.Checked = True
 
-                ' Example: "RGBA(10, 20, 30, 40)" becomes "10,20,30,40", split into four parts in
-                ' R, G, B, A order.
-                Dim colorString = value.ToLower.Replace("rgba(", "").Replace(")", "").Replace(" ", "")
-                Dim sValues = colorString.Split(",")
-                ' Each assignment raises that control's ValueChanged, so the preview follows as
-                ' the fields load.
-                Rvalue.Value = sValues(0)
-                Gvalue.Value = sValues(1)
-                Bvalue.Value = sValues(2)
-                Avalue.Value = sValues(3)
+                    ' Example: "RGBA(10, 20, 30, 40)" becomes "10,20,30,40", split into four parts in
+                    ' R, G, B, A order.
+                    Dim colorString = value.ToLower.Replace("rgba(", "").Replace(")", "").Replace(" ", "")
+                    Dim sValues = colorString.Split(",")
+                    ' Each assignment raises that control's ValueChanged, so the preview follows as
+                    ' the fields load.
+                    Rvalue.Value = sValues(0)
+                    Gvalue.Value = sValues(1)
+                    Bvalue.Value = sValues(2)
+                    Avalue.Value = sValues(3)
 
-            ElseIf value.ToLower.StartsWith("rgb") Then
-                RGBOption.Checked = True
-                Dim colorString = value.ToLower.Replace("rgb(", "").Replace(")", "").Replace(" ", "")
-                Dim sValues = colorString.Split(",")
-                Rvalue.Value = sValues(0)
-                Gvalue.Value = sValues(1)
-                Bvalue.Value = sValues(2)
+                ElseIf value.ToLower.StartsWith("rgb") Then
+                    RGBOption.Checked = True
+                    Dim colorString = value.ToLower.Replace("rgb(", "").Replace(")", "").Replace(" ", "")
+                    Dim sValues = colorString.Split(",")
+                    Rvalue.Value = sValues(0)
+                    Gvalue.Value = sValues(1)
+                    Bvalue.Value = sValues(2)
 
-            ElseIf value.StartsWith("#") Then
-                HexadecimalOption.Checked = True
-                Hexadecimal.Text = value
+                ElseIf value.StartsWith("#") Then
+                    HexadecimalOption.Checked = True
+                    Hexadecimal.Text = value
 
-            ElseIf Named.Items.Contains(value) Then
-                NamedOption.Checked = True
-                Named.Text = value
-            Else
+                ElseIf Named.Items.Contains(value) Then
+                    NamedOption.Checked = True
+                    Named.Text = value
+                Else
+                    MessageBox.Show("Unknowen Color Format", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+
+                End If
+            Catch ex As Exception When TypeOf ex Is ArgumentException OrElse
+                    TypeOf ex Is IndexOutOfRangeException OrElse TypeOf ex Is InvalidCastException
+                ' A component that is out of range, missing or not a number is an unknown format too.
                 MessageBox.Show("Unknowen Color Format", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-
-            End If
+            End Try
             ' Stored in every branch, including the unknown-format one.
             localcolor = value
         End Set
@@ -61,6 +67,8 @@ Public Class AdvancedColorDialog
         ElseIf NamedOption.Checked Then
             ' An empty name leaves the setter at its first check, so the previous Color stays.
             Color = Named.Text
+            ' The setter has shown its error for a name not in the list; the dialog stays open.
+            If Named.Text <> "" AndAlso Not Named.Items.Contains(Named.Text) Then Exit Sub
         ElseIf HexadecimalOption.Checked Then
             Color = Hexadecimal.Text
         End If

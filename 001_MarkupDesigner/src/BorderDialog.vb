@@ -1,8 +1,11 @@
 ''' <summary>
 ''' Composes a border setting in Ret from the width, unit, style and colour, separated by spaces.
-''' Each handler rebuilds Ret from the controls rather than editing the existing text.
+''' Each handler rebuilds Ret from the controls and the chosen colour rather than editing the
+''' existing text.
 ''' </summary>
 Public Class BorderDialog
+
+    Private BorderColor As String
 
     '*****************************************************************************************************
 
@@ -34,17 +37,17 @@ Public Class BorderDialog
     'BROWSE BUTTON HANDLER  ******************************************************************
 
     Private Sub Browse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Browse.Click
-        Dim FileDialog As New AdvancedColorDialog
+        Using FileDialog As New AdvancedColorDialog
 
-        ' Any result other than Cancel is taken as acceptance.
-        If FileDialog.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
-            ColorImg.BackColor = FileDialog.PreView.BackColor
-            ' Only this handler writes all four parts. For example, width 2, unit "px" and style
-            ' "solid" give "2px solid " followed by the chosen colour's text. Changing the width,
-            ' unit or style afterwards rewrites Ret with fewer parts, so the colour has to be
-            ' chosen last.
-            Ret.Text = Thick.Value & Kind.Text & " " & Style.Text & " " & FileDialog.Color
-        End If
+            ' Any result other than Cancel is taken as acceptance.
+            If FileDialog.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
+                ColorImg.BackColor = FileDialog.PreView.BackColor
+                ' The colour's text is kept, so changing the width, unit or style afterwards keeps it.
+                ' For example, width 2, unit "px", style "solid" and colour "red" give "2px solid red".
+                BorderColor = FileDialog.Color
+                Ret.Text = Thick.Value & Kind.Text & " " & Style.Text & " " & FileDialog.Color
+            End If
+        End Using
 
     End Sub
 
@@ -55,7 +58,7 @@ Public Class BorderDialog
     Private Sub Style_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Style.SelectedIndexChanged
 
         'Updates the return text property according to the new value.
-        Ret.Text = Thick.Value & Kind.Text & " " & Style.Text
+        Ret.Text = Trim(Thick.Value & Kind.Text & " " & Style.Text & " " & BorderColor)
 
 
     End Sub
@@ -67,7 +70,7 @@ Public Class BorderDialog
     Private Sub Kind_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kind.SelectedIndexChanged
 
         'Updates the return text property according to the new value.
-        Ret.Text = Thick.Value & Kind.Text
+        Ret.Text = Trim(Thick.Value & Kind.Text & " " & Style.Text & " " & BorderColor)
 
 
     End Sub
@@ -78,7 +81,7 @@ Public Class BorderDialog
     Private Sub Thick_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Thick.ValueChanged
 
         'Updates the return text property according to the new value.
-        Ret.Text = Thick.Value
+        Ret.Text = Trim(Thick.Value & Kind.Text & " " & Style.Text & " " & BorderColor)
 
     End Sub
 

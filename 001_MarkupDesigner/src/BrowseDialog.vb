@@ -62,7 +62,9 @@ Public Class BrowseDialog
     End Property
 
     Private Sub Explorer_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Explorer.DoubleClick
-        txtFilename.Text = AddTreeParent(Explorer.SelectedNode, "file:///dvddisc") & "/" & Explorer.SelectedNode.Text
+        txtFilename.Text = AddTreeParent(Explorer.SelectedNode, "file:///dvddisc")
+        ' The root stands for the disc itself; its text also names the project folder.
+        If Explorer.SelectedNode.Parent IsNot Nothing Then txtFilename.Text &= "/" & Explorer.SelectedNode.Text
     End Sub
 
     Private Function AddTreeParent(ByVal treenodes As TreeNode, ByVal Input As String) As String

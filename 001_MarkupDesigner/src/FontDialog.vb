@@ -7,10 +7,14 @@ Public Class FontDialog
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Color = pxColor.BackColor
         FontPath = Environment.GetFolderPath(Environment.SpecialFolder.Fonts) & "\" & Fonts.SelectedItem
-        Dim superfont As String = CType(Fonts.SelectedItem, String)
-        ' The family name is the file name before its first dot, so "arial.ttf" gives "arial". The
-        ' size is in pixels, at least 1.
-        Font = New Font(superfont.Split("."c)(0), Convert.ToSingle(emSize.Value), FontStyle.Regular, GraphicsUnit.Pixel)
+        Dim superfont As String
+        ' The family name is read from the chosen file, since a file name such as
+        ' "DejaVuSerif-Bold.ttf" need not match it. The size is in pixels, at least 1.
+        Using FontFile As New Drawing.Text.PrivateFontCollection
+            FontFile.AddFontFile(FontPath)
+            superfont = FontFile.Families(0).Name
+        End Using
+        Font = New Font(superfont, Convert.ToSingle(emSize.Value), FontStyle.Regular, GraphicsUnit.Pixel)
         Me.Close()
     End Sub
 
@@ -22,8 +26,8 @@ Public Class FontDialog
     Private Sub FontDialog_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim files As String() = System.IO.Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.Fonts))
         For Each file As String In files
-            ' Only files whose extension is exactly lowercase .ttf are listed.
-            If Path.GetExtension(file) = ".ttf" Then
+            ' Only files with the .ttf extension, in any case, are listed.
+            If Path.GetExtension(file).ToLower = ".ttf" Then
                 Fonts.Items.Add(Path.GetFileName(file))
             End If
         Next
@@ -32,9 +36,9 @@ Public Class FontDialog
 
     Private Sub ColorBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ColorBrowse.Click
         With ColorDialog
-            ' The picker always opens on white, and its colour is copied back even after cancel.
+            ' The picker always opens on white; cancelling it keeps the colour chosen before.
             .Color = Drawing.Color.White
-            .ShowDialog()
+            If .ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
         End With
         pxColor.BackColor = ColorDialog.Color
     End Sub

@@ -153,11 +153,12 @@ Public Class Form
     ''' </summary>
     Private Sub ContentButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentButton.Click
         If Editor.SelectedNode Is Nothing Then Exit Sub
-        Dim dlg As New Contentinput
-        If Contents.ContainsKey(Editor.SelectedNode) Then dlg.Content = Contents(Editor.SelectedNode)
-        If dlg.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
-        Contents(Editor.SelectedNode) = dlg.Content
-        ShowNode(Editor.SelectedNode)
+        Using dlg As New Contentinput
+            If Contents.ContainsKey(Editor.SelectedNode) Then dlg.Content = Contents(Editor.SelectedNode)
+            If dlg.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+            Contents(Editor.SelectedNode) = dlg.Content
+            ShowNode(Editor.SelectedNode)
+        End Using
     End Sub
 
     ''' <summary>
@@ -166,17 +167,18 @@ Public Class Form
     ''' </summary>
     Private Sub FontButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontButton.Click
         If Editor.SelectedNode Is Nothing Then Exit Sub
-        Dim dlg As New FontDialog
-        If dlg.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
-        Dim Element As Object = Editor.SelectedNode.Tag
-        WriteAttribute(Element, "font", dlg.FontPath)
-        WriteAttribute(Element, "fontSize", dlg.emSize.Value & "px")
-        WriteAttribute(Element, "color", "rgb(" & dlg.Color.R & "," & dlg.Color.G & "," & dlg.Color.B & ")")
-        If dlg.Begin.MaskCompleted Then WriteAttribute(Element, "begin", dlg.Begin.Text)
-        If dlg.Ende.MaskCompleted Then
-            WriteAttribute(Element, "End", dlg.Ende.Text)
-            WriteAttribute(Element, "EndTime", dlg.Ende.Text)
-        End If
-        Grid.Refresh()
+        Using dlg As New FontDialog
+            If dlg.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
+            Dim Element As Object = Editor.SelectedNode.Tag
+            WriteAttribute(Element, "font", dlg.FontPath)
+            WriteAttribute(Element, "fontSize", dlg.emSize.Value & "px")
+            WriteAttribute(Element, "color", "rgb(" & dlg.Color.R & "," & dlg.Color.G & "," & dlg.Color.B & ")")
+            If dlg.Begin.MaskCompleted Then WriteAttribute(Element, "begin", dlg.Begin.Text)
+            If dlg.Ende.MaskCompleted Then
+                WriteAttribute(Element, "End", dlg.Ende.Text)
+                WriteAttribute(Element, "EndTime", dlg.Ende.Text)
+            End If
+            Grid.Refresh()
+        End Using
     End Sub
 End Class

@@ -130,18 +130,19 @@ Public Class PropertyPathExpressionDialog
         If svc Is Nothing Then Return value
 
         ' The current value is not loaded, so the dialog always starts empty.
-        Dim dlg As New PathExpressionDialog
+        Using dlg As New PathExpressionDialog
 
-        ' Display the dialog- if the user clicks OK,
-        ' return the path expression they built.
-        If svc.ShowDialog(dlg) = System.Windows.Forms.DialogResult.OK Then
-            ' OK returns whatever SelectControl holds, including an empty string if nothing was
-            ' built.
-            Return dlg.SelectControl.Text
-        Else
-            ' Otherwise, return the original value.
-            Return value
-        End If
+            ' Display the dialog- if the user clicks OK,
+            ' return the path expression they built.
+            If svc.ShowDialog(dlg) = System.Windows.Forms.DialogResult.OK Then
+                ' OK returns whatever SelectControl holds, including an empty string if nothing was
+                ' built.
+                Return dlg.SelectControl.Text
+            Else
+                ' Otherwise, return the original value.
+                Return value
+            End If
+        End Using
     End Function
 
 End Class

@@ -25,20 +25,21 @@ Public Class PropertyBorderDialog
         'Bail if we didn't get anything.
         If svc Is Nothing Then Return value
 
-        Dim dlg As New BorderDialog
+        Using dlg As New BorderDialog
 
-        ' Prefilled so the dialog opens on the current border.
-        dlg.Ret.Text = value
+            ' Prefilled so the dialog opens on the current border.
+            dlg.Ret.Text = value
 
-        ' Display the dialog- if the user clicks OK,
-        ' return the border they chose.
-        If svc.ShowDialog(dlg) = System.Windows.Forms.DialogResult.OK Then
-            ' Cancel or close returns the original object untouched, so the grid sees no change.
-            Return dlg.Ret.Text
-        Else
-            ' Otherwise, return the original value.
-            Return value
-        End If
+            ' Display the dialog- if the user clicks OK,
+            ' return the border they chose.
+            If svc.ShowDialog(dlg) = System.Windows.Forms.DialogResult.OK Then
+                ' Cancel or close returns the original object untouched, so the grid sees no change.
+                Return dlg.Ret.Text
+            Else
+                ' Otherwise, return the original value.
+                Return value
+            End If
+        End Using
     End Function
 
 End Class

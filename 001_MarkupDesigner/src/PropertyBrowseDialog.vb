@@ -25,20 +25,21 @@ Public Class PropertyBrowseDialog
         'Bail if we didn't get anything.
         If svc Is Nothing Then Return value
 
-        Dim dlg As New BrowseDialog
+        Using dlg As New BrowseDialog
 
-        ' Prefilled with the current file name so the user edits it rather than starting blank.
-        dlg.txtFilename.Text = value
+            ' Prefilled with the current file name so the user edits it rather than starting blank.
+            dlg.txtFilename.Text = value
 
-        ' Display the dialog- if the user clicks OK,
-        ' return the file they chose.
-        If svc.ShowDialog(dlg) = System.Windows.Forms.DialogResult.OK Then
-            ' Only an OK result replaces the value; any other result keeps the original object.
-            Return dlg.txtFilename.Text
-        Else
-            ' Otherwise, return the original value.
-            Return value
-        End If
+            ' Display the dialog- if the user clicks OK,
+            ' return the file they chose.
+            If svc.ShowDialog(dlg) = System.Windows.Forms.DialogResult.OK Then
+                ' Only an OK result replaces the value; any other result keeps the original object.
+                Return dlg.txtFilename.Text
+            Else
+                ' Otherwise, return the original value.
+                Return value
+            End If
+        End Using
     End Function
 
 End Class

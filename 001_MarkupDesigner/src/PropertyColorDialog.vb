@@ -26,19 +26,20 @@ Public Class PropertyColorDialog
         'Bail if we didn't get anything.
         If svc Is Nothing Then Return value
 
-        Dim dlg As New AdvancedColorDialog
-        ' The grid passes an Object, so it is converted to a string before the dialog shows it.
-        dlg.Color = CStr(value)
+        Using dlg As New AdvancedColorDialog
+            ' The grid passes an Object, so it is converted to a string before the dialog shows it.
+            dlg.Color = CStr(value)
 
-        ' Display the dialog- if the user clicks OK,
-        ' return the color they chose. 
-        If svc.ShowDialog(dlg) = System.Windows.Forms.DialogResult.OK Then
-            ' Only an OK result replaces the value; cancelling leaves the grid's value as it was.
-            Return dlg.Color
-        Else
-            ' Otherwise, return the original color.
-            Return value
-        End If
+            ' Display the dialog- if the user clicks OK,
+            ' return the color they chose. 
+            If svc.ShowDialog(dlg) = System.Windows.Forms.DialogResult.OK Then
+                ' Only an OK result replaces the value; cancelling leaves the grid's value as it was.
+                Return dlg.Color
+            Else
+                ' Otherwise, return the original color.
+                Return value
+            End If
+        End Using
     End Function
 
 End Class

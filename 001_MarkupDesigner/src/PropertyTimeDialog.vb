@@ -25,18 +25,19 @@ Public Class PropertyTimeDialog
         'Bail if we didn't get anything.
         If svc Is Nothing Then Return value
 
-        Dim dlg As New TimeDialog
-        ' A new element's time is Nothing, which the masked box does not take.
-        dlg.Time.Text = Convert.ToString(value)
+        Using dlg As New TimeDialog
+            ' A new element's time is Nothing, which the masked box does not take.
+            dlg.Time.Text = Convert.ToString(value)
 
-        ' Display the dialog- if the user clicks OK,
-        ' return the time they entered.
-        If svc.ShowDialog(dlg) = System.Windows.Forms.DialogResult.OK Then
-            Return dlg.Time.Text
-        Else
-            ' Otherwise, return the original value.
-            Return value
-        End If
+            ' Display the dialog- if the user clicks OK,
+            ' return the time they entered.
+            If svc.ShowDialog(dlg) = System.Windows.Forms.DialogResult.OK Then
+                Return dlg.Time.Text
+            Else
+                ' Otherwise, return the original value.
+                Return value
+            End If
+        End Using
     End Function
 
 End Class

@@ -63,7 +63,7 @@ Public Class CommandTests
     End Sub
 
     <Fact>
-    Public Sub FontListHoldsTheFolderTtfFilesOnly()
+    Public Sub FontListHoldsTheFolderTtfFilesOnlyAndOkTakesTheFamilyFromTheFile()
         Dim Other = Path.Combine(FontsFolder, "notes-" & Guid.NewGuid.ToString("N") & ".txt")
         File.WriteAllText(Other, "")
         Try
@@ -72,6 +72,10 @@ Public Class CommandTests
                 Dim Expected = Directory.GetFiles(FontsFolder, "*.ttf").Select(Function(Name) Path.GetFileName(Name)).OrderBy(Function(Name) Name, StringComparer.Ordinal).ToArray
                 Assert.NotEmpty(Expected)
                 Assert.Equal(Expected, Dialog.Fonts.Items.Cast(Of String).OrderBy(Function(Name) Name, StringComparer.Ordinal).ToArray)
+
+                Dialog.Fonts.SelectedItem = "DejaVuSerif-Bold.ttf"
+                Dialog.OK_Button.PerformClick()
+                Assert.Equal("DejaVu Serif", Dialog.Font.FontFamily.Name)
             End Using
         Finally
             File.Delete(Other)

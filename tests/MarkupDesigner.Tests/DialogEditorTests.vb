@@ -50,7 +50,25 @@ Public Class DialogEditorTests
     End Sub
 
     <Fact>
-    Public Sub BorderEditorBuildsWidthUnitAndStyle()
+    Public Sub ColorEditorReportsAnRgbItCannotLoadAndStillOpens()
+        For Each Given In {"rgb(300,0,0)", "rgb(10,20)"}
+            Dim Shown As String = Nothing
+            Answer(Of System.Windows.Forms.Form)(
+                Sub(Box)
+                    Shown = Box.Text
+                    Box.Close()
+                End Sub)
+            Assert.Equal("red", ColorRoundTrip(Given,
+                Sub(Dialog)
+                    Dialog.NamedOption.Checked = True
+                    Dialog.Named.Text = "red"
+                End Sub))
+            Assert.Equal("Error", Shown)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub BorderEditorBuildsWidthUnitStyleAndColour()
         Dim Built = New PropertyBorderDialog().EditValue(Nothing, New FakeEditorService(
             Sub(Dialog)
                 Dim Border = CType(Dialog, BorderDialog)
@@ -60,6 +78,32 @@ Public Class DialogEditorTests
                 Border.OK_Button.PerformClick()
             End Sub), "1em none")
         Assert.Equal("2px solid", Built)
+
+        ' Each part changed after the colour keeps the others.
+        Dim Steps As New List(Of String)
+        Dim Changed = New PropertyBorderDialog().EditValue(Nothing, New FakeEditorService(
+            Sub(Dialog)
+                Dim Border = CType(Dialog, BorderDialog)
+                Border.Thick.Value = 2
+                Border.Kind.SelectedItem = "px"
+                Border.Style.SelectedItem = "solid"
+                Answer(Of AdvancedColorDialog)(
+                    Sub(Colour)
+                        Colour.NamedOption.Checked = True
+                        Colour.Named.Text = "red"
+                        Colour.OK_Button.PerformClick()
+                    End Sub)
+                Border.Browse.PerformClick()
+                Steps.Add(Border.Ret.Text)
+                Border.Thick.Value = 3
+                Steps.Add(Border.Ret.Text)
+                Border.Kind.SelectedItem = "em"
+                Steps.Add(Border.Ret.Text)
+                Border.Style.SelectedItem = "hidden"
+                Border.OK_Button.PerformClick()
+            End Sub), "")
+        Assert.Equal({"2px solid red", "3px solid red", "3em solid red"}, Steps)
+        Assert.Equal("3em hidden red", Changed)
 
         Dim Kept = New PropertyBorderDialog().EditValue(Nothing, New FakeEditorService(
             Sub(Dialog)
