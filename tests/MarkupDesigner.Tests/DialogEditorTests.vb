@@ -69,24 +69,14 @@ Public Class DialogEditorTests
 
     <Fact>
     Public Sub BorderEditorBuildsWidthUnitStyleAndColour()
+        Dim Steps As New List(Of String)
         Dim Built = New PropertyBorderDialog().EditValue(Nothing, New FakeEditorService(
             Sub(Dialog)
                 Dim Border = CType(Dialog, BorderDialog)
                 Border.Thick.Value = 2
                 Border.Kind.SelectedItem = "px"
                 Border.Style.SelectedItem = "solid"
-                Border.OK_Button.PerformClick()
-            End Sub), "1em none")
-        Assert.Equal("2px solid", Built)
-
-        ' Each part changed after the colour keeps the others.
-        Dim Steps As New List(Of String)
-        Dim Changed = New PropertyBorderDialog().EditValue(Nothing, New FakeEditorService(
-            Sub(Dialog)
-                Dim Border = CType(Dialog, BorderDialog)
-                Border.Thick.Value = 2
-                Border.Kind.SelectedItem = "px"
-                Border.Style.SelectedItem = "solid"
+                Steps.Add(Border.Ret.Text)
                 Answer(Of AdvancedColorDialog)(
                     Sub(Colour)
                         Colour.NamedOption.Checked = True
@@ -95,15 +85,16 @@ Public Class DialogEditorTests
                     End Sub)
                 Border.Browse.PerformClick()
                 Steps.Add(Border.Ret.Text)
+                ' Each part changed after the colour keeps the others.
                 Border.Thick.Value = 3
                 Steps.Add(Border.Ret.Text)
                 Border.Kind.SelectedItem = "em"
                 Steps.Add(Border.Ret.Text)
                 Border.Style.SelectedItem = "hidden"
                 Border.OK_Button.PerformClick()
-            End Sub), "")
-        Assert.Equal({"2px solid red", "3px solid red", "3em solid red"}, Steps)
-        Assert.Equal("3em hidden red", Changed)
+            End Sub), "1em none")
+        Assert.Equal({"2px solid", "2px solid red", "3px solid red", "3em solid red"}, Steps)
+        Assert.Equal("3em hidden red", Built)
 
         Dim Kept = New PropertyBorderDialog().EditValue(Nothing, New FakeEditorService(
             Sub(Dialog)
