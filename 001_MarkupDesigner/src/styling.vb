@@ -46,11 +46,7 @@ Description("The xml:space attribute specifies how whitespace is treated.")> _
         Get
             ' Reading this getter empties the shared Form.Dropper list, so choices loaded by
             ' another property's getter do not carry over to this one.
-            Dim l As System.Windows.Forms.ComboBox.ObjectCollection
-            l = Form.Dropper.Items()
-
-            l.Clear()
-            l = Nothing
+            Form.Dropper.Items.Clear()
             Return aspace
         End Get
         Set(ByVal value As String)

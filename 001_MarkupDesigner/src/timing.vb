@@ -26,14 +26,12 @@ Editor(GetType(PropertyTimeDialog), GetType(System.Drawing.Design.UITypeEditor))
             ' Each read reloads the allowed clock values into the shared Form.Dropper list.
             ' Clearing first keeps repeated reads from duplicating entries, and the list holds
             ' whichever property was read last.
-            Dim l As System.Windows.Forms.ComboBox.ObjectCollection
-            l = Form.Dropper.Items()
-
-            l.Clear()
-            l.Add("application")
-            l.Add("page")
-            l.Add("title")
-            l = Nothing
+            With Form.Dropper.Items
+                .Clear()
+                .Add("application")
+                .Add("page")
+                .Add("title")
+            End With
             Return aclock
         End Get
         Set(ByVal value As String)
@@ -63,11 +61,7 @@ Editor(GetType(PropertyTimeDialog), GetType(System.Drawing.Design.UITypeEditor))
 
             ' dur has no fixed choices, so its getter only empties the shared list that clock or
             ' timeContainer may have filled.
-            Dim l As System.Windows.Forms.ComboBox.ObjectCollection
-            l = Form.Dropper.Items()
-
-            l.Clear()
-            l = Nothing
+            Form.Dropper.Items.Clear()
             Return adur
         End Get
         Set(ByVal value As String)
@@ -105,13 +99,11 @@ Description("The id attribute can be used with an element to associate a unique 
         Get
             ' Same pattern as clock: clear, then add par and seq, so the list never mixes these
             ' values with the clock values.
-            Dim l As System.Windows.Forms.ComboBox.ObjectCollection
-            l = Form.Dropper.Items()
-
-            l.Clear()
-            l.Add("par")
-            l.Add("seq")
-            l = Nothing
+            With Form.Dropper.Items
+                .Clear()
+                .Add("par")
+                .Add("seq")
+            End With
             Return atimeContainer
         End Get
         Set(ByVal value As String)
@@ -145,12 +137,8 @@ Description("The xml:lang attribute specifies the language or locale of the cont
 Description("The xml:space attribute specifies how whitespace is treated.")> _
     Public Property space() As String
         Get
-            Dim l As System.Windows.Forms.ComboBox.ObjectCollection
             ' As with dur, this only empties the shared list; xml:space offers no choices here.
-            l = Form.Dropper.Items()
-
-            l.Clear()
-            l = Nothing
+            Form.Dropper.Items.Clear()
             Return aspace
         End Get
         Set(ByVal value As String)
