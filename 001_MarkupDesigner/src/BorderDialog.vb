@@ -37,15 +37,15 @@ Public Class BorderDialog
     'BROWSE BUTTON HANDLER  ******************************************************************
 
     Private Sub Browse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Browse.Click
-        Using FileDialog As New AdvancedColorDialog
+        Using dlg As New AdvancedColorDialog
 
             ' Any result other than Cancel is taken as acceptance.
-            If FileDialog.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
-                ColorImg.BackColor = FileDialog.PreView.BackColor
+            If dlg.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
+                ColorImg.BackColor = dlg.PreView.BackColor
                 ' The colour's text is kept, so changing the width, unit or style afterwards keeps it.
                 ' For example, width 2, unit "px", style "solid" and colour "red" give "2px solid red".
-                BorderColor = FileDialog.Color
-                Ret.Text = Thick.Value & Kind.Text & " " & Style.Text & " " & FileDialog.Color
+                BorderColor = dlg.Color
+                Ret.Text = Thick.Value & Kind.Text & " " & Style.Text & " " & dlg.Color
             End If
         End Using
 

@@ -29,8 +29,8 @@ Public Class BrowseDialog
         Dim Files As String()
         For Each Dir As String In Dirs
             Dim newNode As TreeNode
-            Dim x() As String = Dir.Split("\"c, "/"c)
-            newNode = TreeNode.Nodes.Add(x(x.Length - 1), x(x.Length - 1), 0)
+            Dim Parts() As String = Dir.Split("\"c, "/"c)
+            newNode = TreeNode.Nodes.Add(Parts(Parts.Length - 1), Parts(Parts.Length - 1), 0)
             FillDirectories(newNode, Dir)
             ' Only files inside subdirectories get nodes; files sitting directly in
             ' ProjectDirectory are not listed, and each folder's subfolders are added before its
@@ -67,13 +67,12 @@ Public Class BrowseDialog
         If Explorer.SelectedNode.Parent IsNot Nothing Then txtFilename.Text &= "/" & Explorer.SelectedNode.Text
     End Sub
 
-    Private Function AddTreeParent(ByVal treenodes As TreeNode, ByVal Input As String) As String
-        If treenodes.Text.StartsWith("dvddisc") Then
+    Private Function AddTreeParent(ByVal Node As TreeNode, ByVal Input As String) As String
+        If Node.Text.StartsWith("dvddisc") Then
             Return Input
         Else
-            If Not treenodes.Parent.Text.StartsWith("dvddisc") Then
-                Dim Final As String = AddTreeParent(treenodes.Parent, Input) & "/" & treenodes.Parent.Text
-                Return Final
+            If Not Node.Parent.Text.StartsWith("dvddisc") Then
+                Return AddTreeParent(Node.Parent, Input) & "/" & Node.Parent.Text
             End If
             Return Input
         End If

@@ -7,14 +7,14 @@ Public Class FontDialog
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Color = pxColor.BackColor
         FontPath = Environment.GetFolderPath(Environment.SpecialFolder.Fonts) & "\" & Fonts.SelectedItem
-        Dim superfont As String
+        Dim FamilyName As String
         ' The family name is read from the chosen file, since a file name such as
         ' "DejaVuSerif-Bold.ttf" need not match it. The size is in pixels, at least 1.
         Using FontFile As New Drawing.Text.PrivateFontCollection
             FontFile.AddFontFile(FontPath)
-            superfont = FontFile.Families(0).Name
+            FamilyName = FontFile.Families(0).Name
         End Using
-        Font = New Font(superfont, Convert.ToSingle(emSize.Value), FontStyle.Regular, GraphicsUnit.Pixel)
+        Font = New Font(FamilyName, Convert.ToSingle(emSize.Value), FontStyle.Regular, GraphicsUnit.Pixel)
         Me.Close()
     End Sub
 
