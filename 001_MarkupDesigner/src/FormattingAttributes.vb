@@ -1,4 +1,3 @@
-Imports Markup_Designer.PropertyGridEx
 Imports System.ComponentModel
 
 ''' <summary>
